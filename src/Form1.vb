@@ -417,6 +417,36 @@ Public Class Form1
         ModeRun = True
         ModePause = False
     End Sub
+    Private Sub RenderTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The time run so far is the time since StartMS plus what PauseCache holds from before a
+        ' pause.
+        StopMS = Environment.TickCount
+        TimeActual = TimeSpan.FromMilliseconds(StopMS - StartMS + PauseCache)
+        Call Vykresli(Fix(TimeActual.TotalHours), TimeActual.Minutes, TimeActual.Seconds, TimeActual.Milliseconds)
+    End Sub
+    Private Sub TimerPause()
+        If Not ModePause Then
+            RenderTimer.Stop()
+            ' The last drawing leaves the time run on the display and in TimeActual, and all of it
+            ' is kept in PauseCache.
+            Call RenderTimer_Tick(Nothing, Nothing)
+            PauseCache = TimeActual.TotalMilliseconds
+            TSSLInfo.Text = "Stopky pozastaveny"
+            ModePause = True
+        Else
+            StartMS = Environment.TickCount
+            Me.RenderTimer.Start()
+            TSSLInfo.Text = "Stopky běží"
+            ModePause = False
+        End If
+    End Sub
+    Private Sub TimerStop()
+        RenderTimer.Stop()
+        ' While paused, the display already shows the final time.
+        If Not ModePause Then Call RenderTimer_Tick(Nothing, Nothing)
+        TSSLInfo.Text = "Stopky zastaveny"
+        ModeRun = False
+    End Sub
 #End Region
 
 #Region "Countdown"
@@ -430,6 +460,30 @@ Public Class Form1
         TSSLInfo.Text = "Odpočítávání běží"
         ModeRun = True
         ModePause = False
+    End Sub
+    Private Sub RenderCountdown_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' The time left is the whole interval less the time since StartMS, and never below zero.
+        RenderCache = Math.Max(CountdownTimer.Interval - (Environment.TickCount - StartMS), 0)
+        TimeActual = TimeSpan.FromMilliseconds(RenderCache)
+        Call Vykresli(Fix(TimeActual.TotalHours), TimeActual.Minutes, TimeActual.Seconds, TimeActual.Milliseconds)
+    End Sub
+    Private Sub CountdownPause()
+        If Not ModePause Then
+            CountdownTimer.Stop()
+            RenderCountdown.Stop()
+            ' The last drawing keeps the time left in RenderCache.
+            Call RenderCountdown_Tick(Nothing, Nothing)
+            TSSLInfo.Text = "Odpočítávání pozastaveno"
+            ModePause = True
+        Else
+            ' The rest of the countdown is again one interval. Timer.Interval throws below 1.
+            CountdownTimer.Interval = Math.Max(RenderCache, 1)
+            StartMS = Environment.TickCount
+            CountdownTimer.Start()
+            RenderCountdown.Start()
+            TSSLInfo.Text = "Odpočítávání běží"
+            ModePause = False
+        End If
     End Sub
     Private Sub CountdownStop()
         ' CountdownPause runs first, and ModePause is then forced to False, whatever state the

@@ -20,6 +20,32 @@ Public Class Form2
     Private ErrMiliSec As Boolean
 
 
+    ''' <summary>
+    ''' Reads the four boxes as typed. An empty box is 0, and a box that holds no whole number in
+    ''' its field's range is named on LabUpozorneni and also counts as 0.
+    ''' </summary>
+    Private Sub Prepocitat()
+        ' TryParse leaves 0 in the field when it fails.
+        ErrHod = Not Byte.TryParse(TxtHod.Text, CntdwnHod) And TxtHod.Text <> ""
+        ErrMin = Not Short.TryParse(TxtMin.Text, CntdwnMin) And TxtMin.Text <> ""
+        ErrSec = Not Integer.TryParse(TxtSec.Text, CntdwnSec) And TxtSec.Text <> ""
+        ErrMiliSec = Not Integer.TryParse(TxtMiliSec.Text, CntdwnMiliSec) And TxtMiliSec.Text <> ""
+
+        CntdwnCelkovyCas = New TimeSpan(0, CntdwnHod, CntdwnMin, CntdwnSec, CntdwnMiliSec)
+        TSSLVyslednyCas.Text = Fix(CntdwnCelkovyCas.TotalHours) & CntdwnCelkovyCas.ToString("\:mm\:ss\,fff")
+
+        Dim Chybne As String = ""
+        If ErrHod Then Chybne &= ", " & LabHod.Text
+        If ErrMin Then Chybne &= ", " & LabMin.Text
+        If ErrSec Then Chybne &= ", " & LabSec.Text
+        If ErrMiliSec Then Chybne &= ", " & Label1.Text
+        If Chybne = "" Then
+            LabUpozorneni.Text = ""
+        Else
+            LabUpozorneni.Text = "Chybně zadané pole:" & vbCrLf & Chybne.Substring(2)
+        End If
+    End Sub
+
     Private Sub OK()
         ' Accepts only under 100 hours with a total above zero. At 100 hours or more the warning
         ' label stays unchanged and only the sound plays.
