@@ -309,7 +309,8 @@ Public Class Form1
                 ModeCountdown = True
                 DisplayTimer(ModeTimer)
                 DisplayCountdown(ModeCountdown)
-                Call Vykresli(Form2.CntdwnHod, Form2.CntdwnMin, Form2.CntdwnSec, Form2.CntdwnMiliSec)
+                TimeActual = TimeSpan.FromMilliseconds(Form2.CntdwnTime)
+                Call Vykresli(Fix(TimeActual.TotalHours), TimeActual.Minutes, TimeActual.Seconds, TimeActual.Milliseconds)
             Else
                 ModeCountdown = False
                 ModeTimer = True
@@ -511,7 +512,8 @@ Public Class Form1
         MsgBox("Odpočítávání skončilo.", MsgBoxStyle.Information, "Konec Odpočítávání")
         My.Computer.Audio.Stop()
         ' The preset countdown value is redrawn so the display is ready for the next start.
-        Call Vykresli(Form2.CntdwnHod, Form2.CntdwnMin, Form2.CntdwnSec, Form2.CntdwnMiliSec)
+        TimeActual = TimeSpan.FromMilliseconds(Form2.CntdwnTime)
+        Call Vykresli(Fix(TimeActual.TotalHours), TimeActual.Minutes, TimeActual.Seconds, TimeActual.Milliseconds)
         ' ModeRun stays True while the alarm box is open.
         ModeRun = False
         TSSLInfo.Text = "Odpočítávání bylo dokončeno"

@@ -49,7 +49,7 @@ Public Class Form2
     Private Sub OK()
         ' Accepts only under 100 hours with a total above zero. At 100 hours or more the warning
         ' label stays unchanged and only the sound plays.
-        If CntdwnHod < 100 And CntdwnCelkovyCas.TotalMilliseconds > 0 Then
+        If CntdwnCelkovyCas.TotalHours < 100 And CntdwnCelkovyCas.TotalMilliseconds > 0 Then
             ' The Double total is converted to Integer, so a span of 1:02:03.004 gives 3723004.
             CntdwnTime = CntdwnCelkovyCas.TotalMilliseconds
             CntdwnEnterPass = True

@@ -33,6 +33,9 @@ Public Class CountdownTests
                 Assert.True(Member(Of Boolean)(f, "ModeCountdown"))
                 Assert.Equal("00:01:30.000", Shown(f))
 
+                SetLength(f, "ButtOK", "TxtMin", "", "TxtSec", "150")
+                Assert.Equal("00:02:30.000", Shown(f))
+
                 SetLength(f, "ButtStorno")
                 Assert.True(Member(Of Boolean)(f, "ModeTimer"))
                 Assert.Equal("00:00:00.000", Shown(f))
@@ -44,7 +47,7 @@ Public Class CountdownTests
         OnOwnThread(
             Sub()
                 Dim f = NewMainWindow()
-                SetLength(f, "ButtOK", "TxtSec", "1")
+                SetLength(f, "ButtOK", "TxtMiliSec", "1000")
                 Dim caption = AnswerMessageBox("OK")
                 Click(f, "PicStart")
                 Assert.Equal("Odpočítávání běží", Status(f))
@@ -143,6 +146,12 @@ Public Class CountdownTests
                 Assert.True(dialog.Visible)
                 Assert.False(dialog.CntdwnEnterPass)
 
+                Member(Of TextBox)(dialog, "TxtHod").Text = ""
+                Member(Of TextBox)(dialog, "TxtSec").Text = "3000000"
+                Press(Member(Of TextBox)(dialog, "TxtSec"), Keys.Enter)
+                Assert.True(dialog.Visible)
+
+                Member(Of TextBox)(dialog, "TxtSec").Text = ""
                 Member(Of TextBox)(dialog, "TxtHod").Text = "99"
                 Press(Member(Of TextBox)(dialog, "TxtHod"), Keys.Enter)
                 Assert.False(dialog.Visible)
