@@ -44,64 +44,57 @@ Public Class Form1
 #Region "Vykresleni ColorButtonu"
     ''' <summary>
     ''' Each Display* switch follows this rule: True shows the highlight image and False clears the
-    ''' picture. PravdivastTemp is always True.
+    ''' picture.
     ''' </summary>
     Private Sub DisplayTimer(ByVal vstup As Boolean)
-        Dim PravdivastTemp As Boolean : PravdivastTemp = True
         If vstup = False Then
             PicTimer.Image = Nothing
-        ElseIf vstup = PravdivastTemp Then
+        Else
             PicTimer.Image = My.Resources.TimerButt
         End If
     End Sub
     Private Sub DisplayCountdown(ByVal vstup As Boolean)
-        Dim PravdivastTemp As Boolean : PravdivastTemp = True
         If vstup = False Then
             PicCountdown.Image = Nothing
-        ElseIf vstup = PravdivastTemp Then
+        Else
             PicCountdown.Image = My.Resources.CountdownButt
         End If
     End Sub
     Private Sub DisplayStart(ByVal vstup As Boolean)
-        Dim PravdivastTemp As Boolean : PravdivastTemp = True
         If vstup = False Then
             PicStart.Image = Nothing
-        ElseIf vstup = PravdivastTemp Then
+        Else
             PicStart.Image = My.Resources.StartButt
         End If
     End Sub
     Private Sub DisplayStop(ByVal vstup As Boolean)
-        Dim PravdivastTemp As Boolean : PravdivastTemp = True
         If vstup = False Then
             PicStop.Image = Nothing
-        ElseIf vstup = PravdivastTemp Then
+        Else
             PicStop.Image = My.Resources.StopButt
         End If
     End Sub
     Private Sub DisplayPause(ByVal vstup As Boolean)
-        Dim PravdivastTemp As Boolean : PravdivastTemp = True
         If vstup = False Then
             PicPause.Image = Nothing
-        ElseIf vstup = PravdivastTemp Then
+        Else
             PicPause.Image = My.Resources.PauseButt
         End If
     End Sub
 #End Region
 
     Private Sub DisplayTecka(ByVal vstup As Boolean)
-        Dim PravdivastTemp As Boolean : PravdivastTemp = True
         If vstup = False Then
             PicTecka.Image = Nothing
-        ElseIf vstup = PravdivastTemp Then
+        Else
             PicTecka.Image = My.Resources.Tecka
         End If
     End Sub
     Private Sub DisplayDvojtecka(ByVal vstup As Boolean)
-        Dim PravdivastTemp As Boolean : PravdivastTemp = True
         If vstup = False Then
             PicDvojtecky1.Image = Nothing
             PicDvojtecky2.Image = Nothing
-        ElseIf vstup = PravdivastTemp Then
+        Else
             PicDvojtecky1.Image = My.Resources.Dvojtecka
             PicDvojtecky2.Image = My.Resources.Dvojtecka
         End If
