@@ -329,7 +329,7 @@ Public Class Form1
         DisplayStart(False)
     End Sub
 
-    Private Sub PicStart_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicStart.Click
+    Private Sub PicStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PicStart.Click
         If ModeRun Then Exit Sub
         If ModeTimer Then
             Call TimerStart()
