@@ -27,7 +27,7 @@ Partial Class Form2
         Me.TxtSec = New System.Windows.Forms.TextBox
         Me.TxtMin = New System.Windows.Forms.TextBox
         Me.TxtHod = New System.Windows.Forms.TextBox
-        Me.Label1 = New System.Windows.Forms.Label
+        Me.LabMiliSec = New System.Windows.Forms.Label
         Me.LabSec = New System.Windows.Forms.Label
         Me.LabMin = New System.Windows.Forms.Label
         Me.LabHod = New System.Windows.Forms.Label
@@ -46,7 +46,7 @@ Partial Class Form2
         Me.GroupBox1.Controls.Add(Me.TxtSec)
         Me.GroupBox1.Controls.Add(Me.TxtMin)
         Me.GroupBox1.Controls.Add(Me.TxtHod)
-        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.LabMiliSec)
         Me.GroupBox1.Controls.Add(Me.LabSec)
         Me.GroupBox1.Controls.Add(Me.LabMin)
         Me.GroupBox1.Controls.Add(Me.LabHod)
@@ -89,15 +89,15 @@ Partial Class Form2
         Me.TxtHod.TabIndex = 1
         Me.TxtHod.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Label1
+        'LabMiliSec
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Label1.Location = New System.Drawing.Point(8, 100)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(61, 13)
-        Me.Label1.TabIndex = 0
-        Me.Label1.Text = "milisekundy"
+        Me.LabMiliSec.AutoSize = True
+        Me.LabMiliSec.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.LabMiliSec.Location = New System.Drawing.Point(8, 100)
+        Me.LabMiliSec.Name = "LabMiliSec"
+        Me.LabMiliSec.Size = New System.Drawing.Size(61, 13)
+        Me.LabMiliSec.TabIndex = 0
+        Me.LabMiliSec.Text = "milisekundy"
         '
         'LabSec
         '
@@ -213,6 +213,6 @@ Partial Class Form2
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents TSSLVyslednyCas As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents TxtMiliSec As System.Windows.Forms.TextBox
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents LabMiliSec As System.Windows.Forms.Label
     Friend WithEvents LabUpozorneni As System.Windows.Forms.Label
 End Class

@@ -38,7 +38,7 @@ Public Class Form2
         If ErrHod Then Chybne &= ", " & LabHod.Text
         If ErrMin Then Chybne &= ", " & LabMin.Text
         If ErrSec Then Chybne &= ", " & LabSec.Text
-        If ErrMiliSec Then Chybne &= ", " & Label1.Text
+        If ErrMiliSec Then Chybne &= ", " & LabMiliSec.Text
         If Chybne = "" Then
             LabUpozorneni.Text = ""
         Else
